@@ -186,10 +186,6 @@ Public Class RecordsForm
     End Sub
 
     Private Sub NewestButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewestButton.Click
-        ' Uses the previous count, so files added since the last scan appear only on a later
-        ' click.
-        counter = maxrec
-
         Dim files As Integer
         Dim dirInfo As New System.IO.DirectoryInfo("c:\Program Files\MCM2 Recorder\")
         Dim fileInfo() As System.IO.FileInfo = dirInfo.GetFiles("*.rac")
@@ -209,6 +205,7 @@ Public Class RecordsForm
         Next
 
         maxrec = files
+        counter = maxrec
 
         ptr = counter - 1
         If ptr < 0 Or ptr >= files Then Exit Sub
