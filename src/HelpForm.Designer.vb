@@ -115,7 +115,6 @@ Partial Class HelpForm
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "MCM2 Recorder"
         Me.ResumeLayout(False)
-        Me.PerformLayout()
 
     End Sub
 

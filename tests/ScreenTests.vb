@@ -1,5 +1,3 @@
-Imports System.Threading
-
 Public Class ScreenTests
     Inherits FormsTest
 
