@@ -19,13 +19,13 @@ Public Class MainForm2
 
     Private Sub RecordsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RecordsButton.Click
 
-        Dim NewBrowser2 As New RecordsForm
+        Dim f As New RecordsForm
 
-        NewBrowser2.Show()
+        f.Show()
 
         ' Hiding rather than closing keeps this menu alive behind the Records screen; each click
         ' creates another RecordsForm.
-        Me.SetVisibleCore(False)
+        Me.Visible = False
 
     End Sub
 
@@ -34,11 +34,11 @@ Public Class MainForm2
 
     Private Sub HelpButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpButton.Click
 
-        Dim NewBrowser3 As New HelpForm
+        Dim f As New HelpForm
 
-        NewBrowser3.Show()
+        f.Show()
 
-        Me.SetVisibleCore(False)
+        Me.Visible = False
     End Sub
 
     Private Sub WarningLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -49,11 +49,11 @@ Public Class MainForm2
 
     Private Sub SetupButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetupButton.Click
         ' The setup screen is MainForm, a separate class from this MainForm2.
-        Dim NewBrowser As New MainForm
+        Dim f As New MainForm
 
-        NewBrowser.Show()
+        f.Show()
 
-        Me.SetVisibleCore(False)
+        Me.Visible = False
     End Sub
 
     Private Sub IntroLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IntroLabel.Click
