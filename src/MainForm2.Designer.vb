@@ -46,7 +46,7 @@ Partial Class MainForm2
         Me.ExitButton.Cursor = System.Windows.Forms.Cursors.Default
         Me.ExitButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExitButton.Location = New System.Drawing.Point(424, 8)
-        Me.ExitButton.Name = "Button5"
+        Me.ExitButton.Name = "ExitButton"
         Me.ExitButton.Size = New System.Drawing.Size(88, 32)
         Me.ExitButton.TabIndex = 9
         Me.ExitButton.Text = "Exit"
@@ -57,7 +57,7 @@ Partial Class MainForm2
         Me.HelpButton.Cursor = System.Windows.Forms.Cursors.Default
         Me.HelpButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HelpButton.Location = New System.Drawing.Point(320, 8)
-        Me.HelpButton.Name = "Button4"
+        Me.HelpButton.Name = "HelpButton"
         Me.HelpButton.Size = New System.Drawing.Size(88, 32)
         Me.HelpButton.TabIndex = 8
         Me.HelpButton.Text = "Help"
@@ -68,7 +68,7 @@ Partial Class MainForm2
         Me.RecordsButton.Cursor = System.Windows.Forms.Cursors.Default
         Me.RecordsButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RecordsButton.Location = New System.Drawing.Point(216, 8)
-        Me.RecordsButton.Name = "Button3"
+        Me.RecordsButton.Name = "RecordsButton"
         Me.RecordsButton.Size = New System.Drawing.Size(88, 32)
         Me.RecordsButton.TabIndex = 7
         Me.RecordsButton.Text = "Records"
@@ -79,7 +79,7 @@ Partial Class MainForm2
         Me.RecorderButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.RecorderButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RecorderButton.Location = New System.Drawing.Point(112, 8)
-        Me.RecorderButton.Name = "Button2"
+        Me.RecorderButton.Name = "RecorderButton"
         Me.RecorderButton.Size = New System.Drawing.Size(88, 32)
         Me.RecorderButton.TabIndex = 6
         Me.RecorderButton.Text = "Recorder"
@@ -89,7 +89,7 @@ Partial Class MainForm2
         Me.SetupButton.BackColor = System.Drawing.SystemColors.Control
         Me.SetupButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SetupButton.Location = New System.Drawing.Point(8, 8)
-        Me.SetupButton.Name = "Button1"
+        Me.SetupButton.Name = "SetupButton"
         Me.SetupButton.Size = New System.Drawing.Size(88, 32)
         Me.SetupButton.TabIndex = 5
         Me.SetupButton.Text = "Setup"
@@ -100,7 +100,7 @@ Partial Class MainForm2
         Me.NotesTextBox.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.NotesTextBox.ForeColor = System.Drawing.Color.White
         Me.NotesTextBox.Location = New System.Drawing.Point(0, 233)
-        Me.NotesTextBox.Name = "TextBox2"
+        Me.NotesTextBox.Name = "NotesTextBox"
         Me.NotesTextBox.Size = New System.Drawing.Size(528, 20)
         Me.NotesTextBox.TabIndex = 11
         Me.NotesTextBox.Text = "Recorder Notes"
@@ -110,7 +110,7 @@ Partial Class MainForm2
         Me.WarningLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WarningLabel.ForeColor = System.Drawing.SystemColors.ControlLightLight
         Me.WarningLabel.Location = New System.Drawing.Point(32, 176)
-        Me.WarningLabel.Name = "Label2"
+        Me.WarningLabel.Name = "WarningLabel"
         Me.WarningLabel.Size = New System.Drawing.Size(456, 48)
         Me.WarningLabel.TabIndex = 14
         Me.WarningLabel.Text = "If race times do not post, review the RECORDS tab for information that may indicat" & _
@@ -121,7 +121,7 @@ Partial Class MainForm2
         '
         Me.DividerLabel.BackColor = System.Drawing.Color.Khaki
         Me.DividerLabel.Location = New System.Drawing.Point(24, 160)
-        Me.DividerLabel.Name = "Label5"
+        Me.DividerLabel.Name = "DividerLabel"
         Me.DividerLabel.Size = New System.Drawing.Size(472, 4)
         Me.DividerLabel.TabIndex = 17
         '
@@ -130,7 +130,7 @@ Partial Class MainForm2
         Me.IntroLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IntroLabel.ForeColor = System.Drawing.Color.Snow
         Me.IntroLabel.Location = New System.Drawing.Point(32, 88)
-        Me.IntroLabel.Name = "Label1"
+        Me.IntroLabel.Name = "IntroLabel"
         Me.IntroLabel.Size = New System.Drawing.Size(472, 56)
         Me.IntroLabel.TabIndex = 18
         Me.IntroLabel.Text = "This Recorder will capture times run with both STANDARD preset and with Valid Cus" & _
@@ -143,7 +143,7 @@ Partial Class MainForm2
         Me.ImportantLabel.Font = New System.Drawing.Font("Bradley Hand ITC", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ImportantLabel.ForeColor = System.Drawing.Color.Yellow
         Me.ImportantLabel.Location = New System.Drawing.Point(128, 48)
-        Me.ImportantLabel.Name = "Label3"
+        Me.ImportantLabel.Name = "ImportantLabel"
         Me.ImportantLabel.Size = New System.Drawing.Size(264, 32)
         Me.ImportantLabel.TabIndex = 19
         Me.ImportantLabel.Text = "I M P O R T A N T"
@@ -165,7 +165,7 @@ Partial Class MainForm2
         Me.Controls.Add(Me.RecorderButton)
         Me.Controls.Add(Me.SetupButton)
         Me.MaximizeBox = False
-        Me.Name = "Form2"
+        Me.Name = "MainForm2"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "MCM2 Recorder"
         Me.ResumeLayout(False)
