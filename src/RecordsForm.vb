@@ -61,8 +61,7 @@ Public Class RecordsForm
         Dim file(files) As String
 
         For Each fsFile In fileInfo
-            Dim fn As String = fsFile.Name
-            file(x) = fn
+            file(x) = fsFile.Name
             x = x + 1
         Next
 
@@ -75,12 +74,7 @@ Public Class RecordsForm
             Exit Sub
         Else
 
-            Dim rec As String
-            rec = file(ptr)
-            Dim lastrace As String
-            lastrace = rec
-
-            Call LoadRace(lastrace)
+            Call LoadRace(file(ptr))
 
         End If
 
@@ -104,8 +98,7 @@ Public Class RecordsForm
         Dim file(files) As String
 
         For Each fsFile In fileInfo
-            Dim fn As String = fsFile.Name
-            file(x) = fn
+            file(x) = fsFile.Name
             x = x + 1
         Next
 
@@ -115,22 +108,17 @@ Public Class RecordsForm
         ' The folder is rescanned on every click, so ptr can fall outside the new count.
         If ptr < 0 Or ptr >= files Then Exit Sub
 
-        Dim rec As String = file(ptr)
-        Dim lastrace As String
-
-        lastrace = rec
-
-        Call LoadRace(lastrace)
+        Call LoadRace(file(ptr))
 
     End Sub
 
-    Public Sub LoadRace(ByVal lastrace As String)
+    Public Sub LoadRace(ByVal raceFile As String)
         ' Only the first eight lines are read; ReadLine returns Nothing past the end, which
         ' concatenates as empty text.
-        Dim sr As New System.IO.StreamReader("c:\Program Files\MCM2 Recorder\" + lastrace)
+        Dim sr As New System.IO.StreamReader("c:\Program Files\MCM2 Recorder\" + raceFile)
         Dim DateStr As String = sr.ReadLine()
-        Dim TimsStr As String = sr.ReadLine()
-        Dim TrakStr As String = sr.ReadLine()
+        Dim TimesStr As String = sr.ReadLine()
+        Dim TrackStr As String = sr.ReadLine()
         Dim DistStr As String = sr.ReadLine()
         Dim ConsStr As String = sr.ReadLine()
         Dim RaceTypeStr As String = sr.ReadLine()
@@ -139,7 +127,7 @@ Public Class RecordsForm
 
         sr.Close()
 
-        RecordTextBox.Text = DateStr + ControlChars.NewLine + TimsStr + ControlChars.NewLine + TrakStr + ControlChars.NewLine + _
+        RecordTextBox.Text = DateStr + ControlChars.NewLine + TimesStr + ControlChars.NewLine + TrackStr + ControlChars.NewLine + _
                                  DistStr + ControlChars.NewLine + ConsStr + ControlChars.NewLine + RaceTypeStr + ControlChars.NewLine + _
                                  WacStr + ControlChars.NewLine + weatherStr
 
@@ -166,8 +154,7 @@ Public Class RecordsForm
         Dim file(files) As String
 
         For Each fsFile In fileInfo
-            Dim fn As String = fsFile.Name
-            file(x) = fn
+            file(x) = fsFile.Name
             x = x + 1
         Next
 
@@ -176,12 +163,7 @@ Public Class RecordsForm
         ptr = counter - 1
         If ptr < 0 Or ptr >= files Then Exit Sub
 
-        Dim rec As String = file(ptr)
-        Dim lastrace As String
-
-        lastrace = rec
-
-        Call LoadRace(lastrace)
+        Call LoadRace(file(ptr))
 
     End Sub
 
@@ -199,8 +181,7 @@ Public Class RecordsForm
         Dim file(files) As String
 
         For Each fsFile In fileInfo
-            Dim fn As String = fsFile.Name
-            file(x) = fn
+            file(x) = fsFile.Name
             x = x + 1
         Next
 
@@ -210,12 +191,7 @@ Public Class RecordsForm
         ptr = counter - 1
         If ptr < 0 Or ptr >= files Then Exit Sub
 
-        Dim rec As String = file(ptr)
-        Dim lastrace As String
-
-        lastrace = rec
-
-        Call LoadRace(lastrace)
+        Call LoadRace(file(ptr))
     End Sub
 
     Private Sub StatusTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusTextBox.TextChanged
